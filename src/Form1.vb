@@ -1,0 +1,6 @@
+Public Class Form1
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Show, not ShowDialog: the closed dialog is disposed, so each table starts afresh.
+        Form7.Show()
+    End Sub
+End Class
