@@ -24,7 +24,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.viewhtml = New System.Windows.Forms.WebBrowser
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btninserttable = New System.Windows.Forms.Button
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -46,21 +46,21 @@ Partial Class Form1
         Me.viewhtml.Size = New System.Drawing.Size(736, 425)
         Me.viewhtml.TabIndex = 0
         '
-        'Button1
+        'btninserttable
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(124, 34)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Insert Table"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btninserttable.Location = New System.Drawing.Point(16, 12)
+        Me.btninserttable.Name = "btninserttable"
+        Me.btninserttable.Size = New System.Drawing.Size(124, 34)
+        Me.btninserttable.TabIndex = 0
+        Me.btninserttable.Text = "Insert Table"
+        Me.btninserttable.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(770, 494)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btninserttable)
         Me.Controls.Add(Me.Panel1)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.Name = "Form1"
@@ -72,6 +72,6 @@ Partial Class Form1
     End Sub
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents viewhtml As System.Windows.Forms.WebBrowser
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btninserttable As System.Windows.Forms.Button
 #End Region
 End Class

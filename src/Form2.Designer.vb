@@ -23,7 +23,7 @@ Partial Class Form2
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.txttext = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnok = New System.Windows.Forms.Button
         Me.his = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
@@ -34,14 +34,14 @@ Partial Class Form2
         Me.txttext.Size = New System.Drawing.Size(300, 23)
         Me.txttext.TabIndex = 0
         '
-        'Button1
+        'btnok
         '
-        Me.Button1.Location = New System.Drawing.Point(237, 41)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 29)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnok.Location = New System.Drawing.Point(237, 41)
+        Me.btnok.Name = "btnok"
+        Me.btnok.Size = New System.Drawing.Size(75, 29)
+        Me.btnok.TabIndex = 1
+        Me.btnok.Text = "OK"
+        Me.btnok.UseVisualStyleBackColor = True
         '
         'his
         '
@@ -54,13 +54,13 @@ Partial Class Form2
         '
         'Form2
         '
-        Me.AcceptButton = Me.Button1
+        Me.AcceptButton = Me.btnok
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.ClientSize = New System.Drawing.Size(324, 82)
         Me.Controls.Add(Me.his)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnok)
         Me.Controls.Add(Me.txttext)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -76,7 +76,7 @@ Partial Class Form2
 
     End Sub
     Friend WithEvents txttext As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnok As System.Windows.Forms.Button
     Friend WithEvents his As System.Windows.Forms.Label
 #End Region
 End Class

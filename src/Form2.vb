@@ -3,7 +3,7 @@ Public Class Form2
         txttext.Text = ""
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         ' his.Text tells who opened the dialog: Form7's "Add New Raw (Headline)" or its "..." caption button.
         If his.Text = "table" Then
             Form7.webtest.DocumentText = Form7.webtest.DocumentText + ("<th>" & txttext.Text & "</th>")

@@ -24,15 +24,15 @@ Partial Class Form7
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.webtest = New System.Windows.Forms.WebBrowser
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.btnheadline = New System.Windows.Forms.Button
+        Me.btndata = New System.Windows.Forms.Button
+        Me.btnendheadline = New System.Windows.Forms.Button
+        Me.btnnext = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.Button8 = New System.Windows.Forms.Button
+        Me.btncaption = New System.Windows.Forms.Button
         Me.txtsize = New System.Windows.Forms.ComboBox
         Me.Label6 = New System.Windows.Forms.Label
-        Me.Button6 = New System.Windows.Forms.Button
+        Me.btninfook = New System.Windows.Forms.Button
         Me.txtalign = New System.Windows.Forms.ComboBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -41,8 +41,8 @@ Partial Class Form7
         Me.txtcolor = New System.Windows.Forms.ComboBox
         Me.txtcap = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.Button7 = New System.Windows.Forms.Button
+        Me.btninserttable = New System.Windows.Forms.Button
+        Me.btnenddata = New System.Windows.Forms.Button
         Me.lblhis = New System.Windows.Forms.Label
         Me.Panel3.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -72,54 +72,54 @@ Partial Class Form7
         Me.webtest.TabIndex = 2
         Me.webtest.WebBrowserShortcutsEnabled = False
         '
-        'Button1
+        'btnheadline
         '
-        Me.Button1.Enabled = False
-        Me.Button1.Location = New System.Drawing.Point(629, 137)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(123, 47)
-        Me.Button1.TabIndex = 29
-        Me.Button1.Text = "Add New Raw (Headline)"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnheadline.Enabled = False
+        Me.btnheadline.Location = New System.Drawing.Point(629, 137)
+        Me.btnheadline.Margin = New System.Windows.Forms.Padding(4)
+        Me.btnheadline.Name = "btnheadline"
+        Me.btnheadline.Size = New System.Drawing.Size(123, 47)
+        Me.btnheadline.TabIndex = 29
+        Me.btnheadline.Text = "Add New Raw (Headline)"
+        Me.btnheadline.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btndata
         '
-        Me.Button2.Enabled = False
-        Me.Button2.Location = New System.Drawing.Point(629, 225)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(123, 47)
-        Me.Button2.TabIndex = 30
-        Me.Button2.Text = "Add New Raw (Data)"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btndata.Enabled = False
+        Me.btndata.Location = New System.Drawing.Point(629, 225)
+        Me.btndata.Margin = New System.Windows.Forms.Padding(4)
+        Me.btndata.Name = "btndata"
+        Me.btndata.Size = New System.Drawing.Size(123, 47)
+        Me.btndata.TabIndex = 30
+        Me.btndata.Text = "Add New Raw (Data)"
+        Me.btndata.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnendheadline
         '
-        Me.Button3.Enabled = False
-        Me.Button3.Location = New System.Drawing.Point(696, 191)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(56, 27)
-        Me.Button3.TabIndex = 31
-        Me.Button3.Text = "End"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnendheadline.Enabled = False
+        Me.btnendheadline.Location = New System.Drawing.Point(696, 191)
+        Me.btnendheadline.Name = "btnendheadline"
+        Me.btnendheadline.Size = New System.Drawing.Size(56, 27)
+        Me.btnendheadline.TabIndex = 31
+        Me.btnendheadline.Text = "End"
+        Me.btnendheadline.UseVisualStyleBackColor = True
         '
-        'Button4
+        'btnnext
         '
-        Me.Button4.Enabled = False
-        Me.Button4.Location = New System.Drawing.Point(696, 279)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(56, 27)
-        Me.Button4.TabIndex = 32
-        Me.Button4.Text = "Next"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.btnnext.Enabled = False
+        Me.btnnext.Location = New System.Drawing.Point(696, 279)
+        Me.btnnext.Name = "btnnext"
+        Me.btnnext.Size = New System.Drawing.Size(56, 27)
+        Me.btnnext.TabIndex = 32
+        Me.btnnext.Text = "Next"
+        Me.btnnext.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button8)
+        Me.GroupBox1.Controls.Add(Me.btncaption)
         Me.GroupBox1.Controls.Add(Me.txtsize)
         Me.GroupBox1.Controls.Add(Me.Label6)
-        Me.GroupBox1.Controls.Add(Me.Button6)
+        Me.GroupBox1.Controls.Add(Me.btninfook)
         Me.GroupBox1.Controls.Add(Me.txtalign)
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.Label2)
@@ -134,14 +134,14 @@ Partial Class Form7
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Main Information"
         '
-        'Button8
+        'btncaption
         '
-        Me.Button8.Location = New System.Drawing.Point(260, 22)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(36, 23)
-        Me.Button8.TabIndex = 38
-        Me.Button8.Text = "..."
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.btncaption.Location = New System.Drawing.Point(260, 22)
+        Me.btncaption.Name = "btncaption"
+        Me.btncaption.Size = New System.Drawing.Size(36, 23)
+        Me.btncaption.TabIndex = 38
+        Me.btncaption.Text = "..."
+        Me.btncaption.UseVisualStyleBackColor = True
         '
         'txtsize
         '
@@ -161,14 +161,14 @@ Partial Class Form7
         Me.Label6.TabIndex = 36
         Me.Label6.Text = "Border Size"
         '
-        'Button6
+        'btninfook
         '
-        Me.Button6.Location = New System.Drawing.Point(663, 81)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(72, 31)
-        Me.Button6.TabIndex = 35
-        Me.Button6.Text = "Info OK"
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.btninfook.Location = New System.Drawing.Point(663, 81)
+        Me.btninfook.Name = "btninfook"
+        Me.btninfook.Size = New System.Drawing.Size(72, 31)
+        Me.btninfook.TabIndex = 35
+        Me.btninfook.Text = "Info OK"
+        Me.btninfook.UseVisualStyleBackColor = True
         '
         'txtalign
         '
@@ -246,23 +246,23 @@ Partial Class Form7
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Caption"
         '
-        'Button5
+        'btninserttable
         '
-        Me.Button5.Location = New System.Drawing.Point(628, 448)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(124, 34)
-        Me.Button5.TabIndex = 34
-        Me.Button5.Text = "Insert Table"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.btninserttable.Location = New System.Drawing.Point(628, 448)
+        Me.btninserttable.Name = "btninserttable"
+        Me.btninserttable.Size = New System.Drawing.Size(124, 34)
+        Me.btninserttable.TabIndex = 34
+        Me.btninserttable.Text = "Insert Table"
+        Me.btninserttable.UseVisualStyleBackColor = True
         '
-        'Button7
+        'btnenddata
         '
-        Me.Button7.Location = New System.Drawing.Point(696, 312)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(56, 27)
-        Me.Button7.TabIndex = 35
-        Me.Button7.Text = "End"
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.btnenddata.Location = New System.Drawing.Point(696, 312)
+        Me.btnenddata.Name = "btnenddata"
+        Me.btnenddata.Size = New System.Drawing.Size(56, 27)
+        Me.btnenddata.TabIndex = 35
+        Me.btnenddata.Text = "End"
+        Me.btnenddata.UseVisualStyleBackColor = True
         '
         'lblhis
         '
@@ -280,13 +280,13 @@ Partial Class Form7
         Me.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.ClientSize = New System.Drawing.Size(770, 494)
         Me.Controls.Add(Me.lblhis)
-        Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.btnenddata)
+        Me.Controls.Add(Me.btninserttable)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnnext)
+        Me.Controls.Add(Me.btnendheadline)
+        Me.Controls.Add(Me.btndata)
+        Me.Controls.Add(Me.btnheadline)
         Me.Controls.Add(Me.Panel3)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -308,10 +308,10 @@ Partial Class Form7
     End Sub
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents webtest As System.Windows.Forms.WebBrowser
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btnheadline As System.Windows.Forms.Button
+    Friend WithEvents btndata As System.Windows.Forms.Button
+    Friend WithEvents btnendheadline As System.Windows.Forms.Button
+    Friend WithEvents btnnext As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents txtcap As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -321,12 +321,12 @@ Partial Class Form7
     Friend WithEvents txtcolor As System.Windows.Forms.ComboBox
     Friend WithEvents txtalign As System.Windows.Forms.ComboBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btninserttable As System.Windows.Forms.Button
+    Friend WithEvents btninfook As System.Windows.Forms.Button
     Friend WithEvents txtsize As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents btnenddata As System.Windows.Forms.Button
     Friend WithEvents lblhis As System.Windows.Forms.Label
-    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents btncaption As System.Windows.Forms.Button
 #End Region
 End Class

@@ -31,19 +31,19 @@ Public Class Form7Tests
     Private Shared Function OpenForm7() As Form7
         Forms.Form7.Dispose() ' a dialog that an earlier test left open
         Forms.Form1.Show()
-        Forms.Form1.Button1.PerformClick()
+        Forms.Form1.btninserttable.PerformClick()
         Return Forms.Form7
     End Function
 
     Private Shared Function InfoOk(ByVal f As Form7, ByVal reply As String) As Form7
         Answer(reply)
-        f.Button6.PerformClick()
+        f.btninfook.PerformClick()
         Return f
     End Function
 
     Private Shared Function EnabledButtons(ByVal f As Form7) As String
-        Dim buttons = {f.Button1, f.Button2, f.Button3, f.Button4, f.Button5, f.Button6, f.Button7, f.Button8}
-        Return String.Join(" ", From b In buttons Where b.Enabled Select b.Name.Substring(6))
+        Dim buttons = {f.btnheadline, f.btndata, f.btnendheadline, f.btnnext, f.btninserttable, f.btninfook, f.btnenddata, f.btncaption}
+        Return String.Join(" ", From b In buttons Where b.Enabled Select b.Name.Substring(3))
     End Function
 
     Private Shared Function MainFieldsEnabled(ByVal f As Form7) As Boolean()
@@ -60,7 +60,7 @@ Public Class Form7Tests
         Dim f = OpenForm7()
         Assert.Equal({"", "White", "Left", "1"}, {f.txtcap.Text, f.txtcolor.Text, f.txtalign.Text, f.txtsize.Text})
         Assert.Equal({True, True, True, True}, MainFieldsEnabled(f))
-        Assert.Equal("6 8", EnabledButtons(f))
+        Assert.Equal("infook caption", EnabledButtons(f))
         Assert.Equal("", f.webtest.DocumentText)
     End Sub
 
@@ -80,30 +80,30 @@ Public Class Form7Tests
         f.txtsize.Text = "2"
         InfoOk(f, "No")
         Assert.Equal({True, True, True, True}, MainFieldsEnabled(f))
-        Assert.Equal("6 8", EnabledButtons(f))
+        Assert.Equal("infook caption", EnabledButtons(f))
         Assert.Equal("", f.webtest.DocumentText)
 
         InfoOk(f, "Yes")
         Assert.Equal({False, False, False, False}, MainFieldsEnabled(f))
-        Assert.Equal("1 3 5", EnabledButtons(f))
+        Assert.Equal("headline endheadline inserttable", EnabledButtons(f))
         Assert.Equal("<table border='2' bgcolor='Red' align='Center'><caption>Fruit</caption><tr>", f.webtest.DocumentText)
     End Sub
 
     <Fact>
     Public Sub DataRowsHoldTheTypedCellsAndANoBreakSpaceForAnEmptyOne()
         Dim f = InfoOk(OpenForm7(), "Yes")
-        f.Button3.PerformClick()
-        Assert.Equal("2 4 5 7", EnabledButtons(f))
+        f.btnendheadline.PerformClick()
+        Assert.Equal("data next inserttable enddata", EnabledButtons(f))
         For Each cell In {"Apple", "", Nothing, "Pear"}
             If cell Is Nothing Then
-                f.Button4.PerformClick()
+                f.btnnext.PerformClick()
             Else
                 Answer("OK", cell)
-                f.Button2.PerformClick()
+                f.btndata.PerformClick()
             End If
         Next
-        f.Button7.PerformClick()
-        Assert.Equal("5", EnabledButtons(f))
+        f.btnenddata.PerformClick()
+        Assert.Equal("inserttable", EnabledButtons(f))
         Assert.Equal("<table border='1' bgcolor='White' align='Left'><caption></caption><tr></tr><tr><td>Apple</td><td>" & ChrW(&HA0) & "</td></tr><tr><td>Pear</td></tr>", f.webtest.DocumentText)
     End Sub
 
@@ -111,15 +111,15 @@ Public Class Form7Tests
     Public Sub InsertTableAppendsTheClosedTableToThePageAndClosesTheDialog()
         Forms.Form1.viewhtml.DocumentText = "<p>Start</p>"
         Dim f = InfoOk(OpenForm7(), "Yes")
-        f.Button5.PerformClick()
+        f.btninserttable.PerformClick()
         Assert.Equal("", f.webtest.DocumentText)
         Assert.False(f.Visible)
         Dim first = "<p>Start</p><table border='1' bgcolor='White' align='Left'><caption></caption><tr></table>"
         Assert.Equal(first, Forms.Form1.viewhtml.DocumentText)
 
-        Forms.Form1.Button1.PerformClick()
+        Forms.Form1.btninserttable.PerformClick()
         f = InfoOk(Forms.Form7, "Yes")
-        f.Button5.PerformClick()
+        f.btninserttable.PerformClick()
         Assert.Equal(first & "<table border='1' bgcolor='White' align='Left'><caption></caption><tr></table>", Forms.Form1.viewhtml.DocumentText)
     End Sub
 
@@ -127,7 +127,7 @@ Public Class Form7Tests
     Public Sub CaptionButtonPutsTheTypedTextIntoTheCaption()
         Dim f = OpenForm7()
         Answer("OK", "Fruit")
-        f.Button8.PerformClick()
+        f.btncaption.PerformClick()
         Assert.Equal("Fruit", f.txtcap.Text)
         InfoOk(f, "Yes")
         Assert.Contains("<caption>Fruit</caption>", f.webtest.DocumentText)
@@ -137,9 +137,9 @@ Public Class Form7Tests
     Public Sub HeadlineButtonAddsHeadingCellsToTheOpenRow()
         Dim f = InfoOk(OpenForm7(), "Yes")
         Answer("OK", "Name")
-        f.Button1.PerformClick()
+        f.btnheadline.PerformClick()
         Answer("OK", "Price")
-        f.Button1.PerformClick()
+        f.btnheadline.PerformClick()
         Assert.Equal("", textSeen)
         Assert.EndsWith("<tr><th>Name</th><th>Price</th>", f.webtest.DocumentText)
     End Sub
